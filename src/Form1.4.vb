@@ -5,6 +5,8 @@ Partial Public Class Form1
     Inherits MetroFramework.Forms.MetroForm
 
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    ''' <summary>Address of the release notes that UpdateInfo shows.</summary>
+    Public aboutnew As String = My.Settings.UpdateServer & "aboutnew.txt"
     ''' <summary>
     ''' Enter here acts as Tab, moving focus to the next control in tab order. Boxes 10 to 17 repeat
     ''' this handler, so the order they step through follows each control's TabIndex.
@@ -114,6 +116,18 @@ Partial Public Class Form1
     Private Sub MetroTextBox17_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MetroTextBox17.KeyPress
         e.Handled = hanyaangka(Asc(e.KeyChar))
     End Sub
+    ''' <summary>
+    ''' Bell times are typed HH:MM:SS, so digits, ':' and Backspace pass and every other character
+    ''' is kept out (True).
+    ''' </summary>
+    Function hanyaangka(ByVal KeyAscii As Integer) As Boolean
+        Select Case KeyAscii
+            Case Asc("0") To Asc("9"), Asc(":"), Keys.Back
+                Return False
+        End Select
+        Return True
+    End Function
+
     Private Sub LabelVersi_Click(sender As Object, e As EventArgs) Handles LabelVersi.Click
 
     End Sub

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits MetroFramework.Forms.MetroForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1502,4 +1518,60 @@ Partial Class Form1
 
     End Sub
 
+    Friend WithEvents Button35 As System.Windows.Forms.Button
+    Friend WithEvents ButtonMixer As MetroFramework.Controls.MetroButton
+    Friend WithEvents ButtonSimpan As MetroFramework.Controls.MetroButton
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MinimizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabelJam As System.Windows.Forms.Label
+    Friend WithEvents LabelNamaSekolah As System.Windows.Forms.Label
+    Friend WithEvents MetroButton2 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton3 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton4 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton5 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton6 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton7 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton8 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton9 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton10 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton11 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton12 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton13 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton14 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton15 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton16 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton17 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton18 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton19 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton20 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton21 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton22 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton23 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton24 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton25 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton26 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton27 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton28 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton29 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton30 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton31 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton32 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton33 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroButton34 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MetroTextBox2 As MetroFramework.Controls.MetroTextBox
+    Friend WithEvents MetroTextBox3 As MetroFramework.Controls.MetroTextBox
+    Friend WithEvents MetroTextBox4 As MetroFramework.Controls.MetroTextBox
+    Friend WithEvents MetroTextBox5 As MetroFramework.Controls.MetroTextBox
+    Friend WithEvents MetroTextBox6 As MetroFramework.Controls.MetroTextBox
+    Friend WithEvents MetroTextBox7 As MetroFramework.Controls.MetroTextBox
+    Friend WithEvents MetroTextBox8 As MetroFramework.Controls.MetroTextBox
+    Friend WithEvents MetroTextBox9 As MetroFramework.Controls.MetroTextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents ToolTip2 As System.Windows.Forms.ToolTip
 End Class

@@ -42,6 +42,16 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        '''<summary>Address of the update server: the newest revision (versi.txt) and its release notes (aboutnew.txt).</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://download.example/app-update/")>  _
+        Public ReadOnly Property UpdateServer() As String
+            Get
+                Return CType(Me("UpdateServer"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

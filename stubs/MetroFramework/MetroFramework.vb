@@ -1,0 +1,211 @@
+' Stand-in for the MetroFramework UI library, which no package registry here serves. It holds only
+' the types and members that Bel Otomatis uses, each on its Windows Forms counterpart: the controls
+' are the plain WinForms ones, Theme gives them the light or dark colours, and MetroMessageBox is a
+' small modal dialog. Style, UseSelectable and the scroll bar settings are kept but change nothing.
+
+Namespace MetroFramework
+
+    Public Enum MetroColorStyle
+        [Default]
+        Green
+    End Enum
+
+    Public Enum MetroThemeStyle
+        [Default]
+        Light
+        Dark
+    End Enum
+
+    Public Enum MetroTextBoxSize
+        Small
+        Medium
+        Tall
+    End Enum
+
+    Public Enum MetroLabelWeight
+        Light
+        Regular
+        Bold
+    End Enum
+
+    Friend Module Themes
+        ''' <summary>Dark gives light text on a dark background; Light and Default the reverse.</summary>
+        Sub Apply(control As Control, theme As MetroThemeStyle)
+            Dim dark As Boolean = theme = MetroThemeStyle.Dark
+            control.BackColor = If(dark, Color.FromArgb(17, 17, 17), Color.White)
+            control.ForeColor = If(dark, Color.FromArgb(204, 204, 204), Color.Black)
+        End Sub
+    End Module
+
+    Public NotInheritable Class MetroMessageBox
+        ''' <summary>Shows message in a modal dialog over owner and returns the button chosen.</summary>
+        Public Shared Function Show(owner As IWin32Window, message As String, title As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Using box As New Forms.MetroForm With {.Text = title, .Resizable = False, .MaximizeBox = False, .MinimizeBox = False,
+                                                   .ShowInTaskbar = False, .StartPosition = FormStartPosition.CenterParent,
+                                                   .ClientSize = New Size(420, 140)}
+                box.Controls.Add(New Label With {.Text = message, .Dock = DockStyle.Fill, .Padding = New Padding(16)})
+                Dim row As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 40, .FlowDirection = FlowDirection.RightToLeft}
+                Dim answers As DialogResult() = If(buttons = MessageBoxButtons.YesNo, {DialogResult.No, DialogResult.Yes}, {DialogResult.OK})
+                For Each answer As DialogResult In answers
+                    row.Controls.Add(New Button With {.Text = answer.ToString(), .DialogResult = answer})
+                Next
+                box.Controls.Add(row)
+                Return box.ShowDialog(owner)
+            End Using
+        End Function
+    End Class
+
+End Namespace
+
+Namespace MetroFramework.Forms
+
+    Public Enum MetroFormTextAlign
+        Left
+        Center
+        Right
+    End Enum
+
+    Public Class MetroForm
+        Inherits Form
+        Private themeStyle As MetroThemeStyle
+
+        Public Property Style As MetroColorStyle
+        Public Property TextAlign As MetroFormTextAlign
+
+        Public Property Theme As MetroThemeStyle
+            Get
+                Return themeStyle
+            End Get
+            Set(value As MetroThemeStyle)
+                themeStyle = value
+                Themes.Apply(Me, value)
+            End Set
+        End Property
+
+        Public Property Resizable As Boolean
+            Get
+                Return FormBorderStyle = FormBorderStyle.Sizable
+            End Get
+            Set(value As Boolean)
+                FormBorderStyle = If(value, FormBorderStyle.Sizable, FormBorderStyle.FixedSingle)
+            End Set
+        End Property
+    End Class
+
+End Namespace
+
+Namespace MetroFramework.Controls
+
+    Public Class MetroButton
+        Inherits Button
+        Private themeStyle As MetroThemeStyle
+        Public Property Style As MetroColorStyle
+        Public Property UseSelectable As Boolean
+
+        Public Property Theme As MetroThemeStyle
+            Get
+                Return themeStyle
+            End Get
+            Set(value As MetroThemeStyle)
+                themeStyle = value
+                Themes.Apply(Me, value)
+            End Set
+        End Property
+    End Class
+
+    Public Class MetroTextBox
+        Inherits TextBox
+        Private themeStyle As MetroThemeStyle
+        Public Property Style As MetroColorStyle
+        Public Property UseSelectable As Boolean
+        Public Property FontSize As MetroTextBoxSize
+
+        Public Property Theme As MetroThemeStyle
+            Get
+                Return themeStyle
+            End Get
+            Set(value As MetroThemeStyle)
+                themeStyle = value
+                Themes.Apply(Me, value)
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>Picks from its list only: setting Text to an item's text selects that item.</summary>
+    Public Class MetroComboBox
+        Inherits ComboBox
+        Private themeStyle As MetroThemeStyle
+        Public Property Style As MetroColorStyle
+        Public Property UseSelectable As Boolean
+        Public Property UseStyleColors As Boolean
+
+        Public Sub New()
+            DropDownStyle = ComboBoxStyle.DropDownList
+        End Sub
+
+        Public Property Theme As MetroThemeStyle
+            Get
+                Return themeStyle
+            End Get
+            Set(value As MetroThemeStyle)
+                themeStyle = value
+                Themes.Apply(Me, value)
+            End Set
+        End Property
+    End Class
+
+    Public Class MetroLabel
+        Inherits Label
+        Private themeStyle As MetroThemeStyle
+        Public Property FontWeight As MetroLabelWeight
+
+        Public Property Theme As MetroThemeStyle
+            Get
+                Return themeStyle
+            End Get
+            Set(value As MetroThemeStyle)
+                themeStyle = value
+                Themes.Apply(Me, value)
+            End Set
+        End Property
+    End Class
+
+    Public Class MetroTabControl
+        Inherits TabControl
+        Private themeStyle As MetroThemeStyle
+        Public Property Style As MetroColorStyle
+        Public Property UseSelectable As Boolean
+
+        Public Property Theme As MetroThemeStyle
+            Get
+                Return themeStyle
+            End Get
+            Set(value As MetroThemeStyle)
+                themeStyle = value
+                Themes.Apply(Me, value)
+            End Set
+        End Property
+    End Class
+
+    Public Class MetroTabPage
+        Inherits TabPage
+        Private themeStyle As MetroThemeStyle
+        Public Property HorizontalScrollbarBarColor As Boolean
+        Public Property HorizontalScrollbarHighlightOnWheel As Boolean
+        Public Property HorizontalScrollbarSize As Integer
+        Public Property VerticalScrollbarBarColor As Boolean
+        Public Property VerticalScrollbarHighlightOnWheel As Boolean
+        Public Property VerticalScrollbarSize As Integer
+
+        Public Property Theme As MetroThemeStyle
+            Get
+                Return themeStyle
+            End Get
+            Set(value As MetroThemeStyle)
+                themeStyle = value
+                Themes.Apply(Me, value)
+            End Set
+        End Property
+    End Class
+
+End Namespace
