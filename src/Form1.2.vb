@@ -102,6 +102,76 @@ Partial Public Class Form1
         cmd.ExecuteNonQuery()
         conn.Close()
     End Sub
+
+    ''' <summary>
+    ''' A timetable chosen by hand or by StartIn shows its times and captions and is kept for the next
+    ''' start.
+    ''' </summary>
+    Private Sub MetroComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MetroComboBox1.SelectedIndexChanged
+        TampilkanJadwal()
+        TampilkanLabel()
+        ChangeStartIn()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the seventeen time boxes into j1 to j17 of the chosen timetable's table.
+    ''' </summary>
+    Private Sub ButtonSimpan_Click(sender As Object, e As EventArgs) Handles ButtonSimpan.Click
+        Call koneksi()
+        cmd = New OleDbCommand("update [" & MetroComboBox1.Text.Replace("]", "") & "] set j1=?, j2=?, j3=?, j4=?, j5=?, j6=?, j7=?, j8=?, j9=?, j10=?, j11=?, j12=?, j13=?, j14=?, j15=?, j16=?, j17=?", conn)
+        cmd.Parameters.AddWithValue("@j1", MetroTextBox1.Text)
+        cmd.Parameters.AddWithValue("@j2", MetroTextBox2.Text)
+        cmd.Parameters.AddWithValue("@j3", MetroTextBox3.Text)
+        cmd.Parameters.AddWithValue("@j4", MetroTextBox4.Text)
+        cmd.Parameters.AddWithValue("@j5", MetroTextBox5.Text)
+        cmd.Parameters.AddWithValue("@j6", MetroTextBox6.Text)
+        cmd.Parameters.AddWithValue("@j7", MetroTextBox7.Text)
+        cmd.Parameters.AddWithValue("@j8", MetroTextBox8.Text)
+        cmd.Parameters.AddWithValue("@j9", MetroTextBox9.Text)
+        cmd.Parameters.AddWithValue("@j10", MetroTextBox10.Text)
+        cmd.Parameters.AddWithValue("@j11", MetroTextBox11.Text)
+        cmd.Parameters.AddWithValue("@j12", MetroTextBox12.Text)
+        cmd.Parameters.AddWithValue("@j13", MetroTextBox13.Text)
+        cmd.Parameters.AddWithValue("@j14", MetroTextBox14.Text)
+        cmd.Parameters.AddWithValue("@j15", MetroTextBox15.Text)
+        cmd.Parameters.AddWithValue("@j16", MetroTextBox16.Text)
+        cmd.Parameters.AddWithValue("@j17", MetroTextBox17.Text)
+        cmd.ExecuteNonQuery()
+        conn.Close()
+        MetroMessageBox.Show(Me, "Waktu bel " & MetroComboBox1.Text & " disimpan.", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+    End Sub
+
+    ''' <summary>
+    ''' Stores the tick in TypeBell.AutoDay; while it is ticked the timetable follows the weekday.
+    ''' </summary>
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        Call koneksi()
+        cmd = New OleDbCommand("update TypeBell set AutoDay=?", conn)
+        cmd.Parameters.AddWithValue("@AutoDay", If(CheckBox1.Checked, "Yes", "No"))
+        cmd.ExecuteNonQuery()
+        conn.Close()
+        If CheckBox1.Checked Then HariOtomatis()
+    End Sub
+
+    ''' <summary>
+    ''' Chooses today's timetable of the normal week, unless it is already chosen.
+    ''' </summary>
+    Sub HariOtomatis()
+        Dim hari As String
+        Select Case Today.DayOfWeek
+            Case DayOfWeek.Monday
+                hari = "Senin"
+            Case DayOfWeek.Friday
+                hari = "Jumat"
+            Case DayOfWeek.Saturday
+                hari = "Sabtu"
+            Case DayOfWeek.Sunday
+                hari = "Minggu"
+            Case Else
+                hari = "Selasa s/d Kamis"
+        End Select
+        If MetroComboBox1.Text <> hari Then MetroComboBox1.Text = hari
+    End Sub
     ''' <summary>
     ''' Picks a WAV file for slot 1 and saves its full path in column j1 of the table for the
     ''' current profile. Column jN always goes with LabelN, MetroTextBoxN and pN, but button numbers

@@ -460,7 +460,7 @@ tmpl2:
     ''' </summary>
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         ' Form2.Label1 receives the key of the clicked label, "L1" here. Each label handler passes
-        ' its own key, up to "L14".
+        ' its own key, up to "L17".
         Dim tutup As String = "L1"
         Dim text As String
         ' With Label1 showing "Jam 1" and schedule "Senin", the title reads: Ubah teks ''Jam 1'' (
@@ -653,6 +653,48 @@ tmpl2:
         Form2.Text = text
         Form2.Label1.Text = tutup
         Form2.MetroTextBox1.Text = Label14.Text
+        Form2.MetroTextBox1.SelectAll()
+        Form2.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Same as Label1_Click for Label15, with key "L15".
+    ''' </summary>
+    Private Sub Label15_Click(sender As Object, e As EventArgs) Handles Label15.Click
+        Dim tutup As String = "L15"
+        Dim text As String
+        text = "Ubah teks " & "''" & Label15.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Text = text
+        Form2.Label1.Text = tutup
+        Form2.MetroTextBox1.Text = Label15.Text
+        Form2.MetroTextBox1.SelectAll()
+        Form2.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Same as Label1_Click for Label16, with key "L16".
+    ''' </summary>
+    Private Sub Label16_Click(sender As Object, e As EventArgs) Handles Label16.Click
+        Dim tutup As String = "L16"
+        Dim text As String
+        text = "Ubah teks " & "''" & Label16.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Text = text
+        Form2.Label1.Text = tutup
+        Form2.MetroTextBox1.Text = Label16.Text
+        Form2.MetroTextBox1.SelectAll()
+        Form2.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Same as Label1_Click for Label17, with key "L17".
+    ''' </summary>
+    Private Sub Label17_Click(sender As Object, e As EventArgs) Handles Label17.Click
+        Dim tutup As String = "L17"
+        Dim text As String
+        text = "Ubah teks " & "''" & Label17.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Text = text
+        Form2.Label1.Text = tutup
+        Form2.MetroTextBox1.Text = Label17.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
     End Sub

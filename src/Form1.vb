@@ -233,6 +233,8 @@ Partial Public Class Form1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' "HH" is the 24-hour clock, so 1:05:09 PM shows as 13:05:09, in the same form as the
         ' schedule times.
+        ' A new day while the automatic option is ticked brings that day's timetable before its bells.
+        If CheckBox1.Checked Then HariOtomatis()
         LabelJam.Text = TimeOfDay.ToString("HH:mm:ss")
     End Sub
 

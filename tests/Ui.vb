@@ -46,29 +46,29 @@ Module Ui
                                    Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
 
-    ''' <summary>
-    ''' Runs action, which opens a modal dialog, and answers the dialog with the button whose text is
-    ''' button. Returns the texts the dialog showed.
-    ''' </summary>
-    Function Answer(action As Action, button As String) As String
-        Dim seen As String = Nothing
+    ''' <summary>Runs action, which opens a modal dialog, and hands the dialog to respond once it shows.</summary>
+    Sub WhenModal(action As Action, respond As Action(Of Form))
+        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
         Dim poll As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler poll.Tick, Sub()
-                                  For Each open As Form In Application.OpenForms
-                                      If open.Modal Then
-                                          poll.Stop()
-                                          seen = open.Text & "|" & String.Join("|", Texts(open))
-                                          For Each candidate As Control In All(open)
-                                              If candidate.Text = button AndAlso TypeOf candidate Is Button Then DirectCast(candidate, Button).PerformClick() : Return
-                                          Next
-                                          open.Close()
-                                          Return
-                                      End If
-                                  Next
+                                  Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso Not before.Contains(f))
+                                  If dialog IsNot Nothing Then
+                                      poll.Stop()
+                                      respond(dialog)
+                                  End If
                               End Sub
         poll.Start()
         action()
         poll.Dispose()
+    End Sub
+
+    ''' <summary>Answers the message box that action opens with the button named button; returns its texts.</summary>
+    Function Answer(action As Action, button As String) As String
+        Dim seen As String = Nothing
+        WhenModal(action, Sub(box)
+                              seen = box.Text & "|" & String.Join("|", All(box).Select(Function(c) c.Text).Where(Function(t) t <> ""))
+                              All(box).OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                          End Sub)
         Return seen
     End Function
 
@@ -79,9 +79,5 @@ Module Ui
             found.AddRange(All(child))
         Next
         Return found
-    End Function
-
-    Private Function Texts(parent As Control) As IEnumerable(Of String)
-        Return All(parent).Select(Function(c) c.Text)
     End Function
 End Module
