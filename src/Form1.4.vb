@@ -175,7 +175,53 @@ Partial Public Class Form1
     Private Sub TentangII_Click(sender As Object, e As EventArgs) Handles TentangII.Click
     End Sub
 
+    ''' <summary>
+    ''' A double-click on the tray icon brings the window back, like Open in the tray menu.
+    ''' </summary>
     Private Sub NotifyIcon1_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
+        Me.Visible = True
+        MinimizeToolStripMenuItem.Enabled = True
+    End Sub
+
+    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
+        Me.Visible = True
+        MinimizeToolStripMenuItem.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Hides the window as closing it does; the bells go on from the tray.
+    ''' </summary>
+    Private Sub MinimizeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MinimizeToolStripMenuItem.Click
+        Me.Visible = False
+        MinimizeToolStripMenuItem.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Ends the program: Form1_FormClosing, which only hides the window, is taken off first, so the
+    ''' close goes through and Form1_FormClosed tells that the bells have stopped.
+    ''' </summary>
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        RemoveHandler Me.FormClosing, AddressOf Form1_FormClosing
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Every 10 ms the motto moves one pixel left through Panel1; once it has gone past the left edge
+    ''' it starts again at the right one.
+    ''' </summary>
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
+        LabelNamaSekolah.Left -= 1
+        If LabelNamaSekolah.Right < 0 Then
+            LabelNamaSekolah.Left = Panel1.Width
+        End If
+    End Sub
+
+    Private Sub ButtonMixer_Click(sender As Object, e As EventArgs) Handles ButtonMixer.Click
+        Process.Start("sndvol")
+    End Sub
+
+    Private Sub LabelJam_Click(sender As Object, e As EventArgs) Handles LabelJam.Click
+        Process.Start("timedate.cpl")
     End Sub
 
 End Class

@@ -22,6 +22,13 @@ Module Ui
                                          body()
                                      Catch ex As Exception
                                          failure = ex
+                                     Finally
+                                         ' Mono finalizes a disposed NotifyIcon once more, and at exit, with X gone, that
+                                         ' crashes the runner: the tray icons go now, while this thread can reach X.
+                                         For Each open As Bel_Otomatis.Form1 In Application.OpenForms.OfType(Of Bel_Otomatis.Form1)().Concat({Form1()}).ToList()
+                                             open.Dispose()
+                                             GC.SuppressFinalize(open.NotifyIcon1)
+                                         Next
                                      End Try
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
@@ -46,12 +53,15 @@ Module Ui
                                    Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
 
-    ''' <summary>Runs action, which opens a modal dialog, and hands the dialog to respond once it shows.</summary>
-    Sub WhenModal(action As Action, respond As Action(Of Form))
+    ''' <summary>
+    ''' Runs action, which opens a modal dialog (of kind, when given) now or once it returns, and hands
+    ''' the dialog to respond.
+    ''' </summary>
+    Sub WhenModal(action As Action, respond As Action(Of Form), Optional kind As Type = Nothing)
         Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
         Dim poll As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler poll.Tick, Sub()
-                                  Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso Not before.Contains(f))
+                                  Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso Not before.Contains(f) AndAlso (kind Is Nothing OrElse kind.IsInstanceOfType(f)))
                                   If dialog IsNot Nothing Then
                                       poll.Stop()
                                       respond(dialog)
@@ -59,7 +69,6 @@ Module Ui
                               End Sub
         poll.Start()
         action()
-        poll.Dispose()
     End Sub
 
     ''' <summary>Answers the message box that action opens with the button named button; returns its texts.</summary>
@@ -68,11 +77,11 @@ Module Ui
         WhenModal(action, Sub(box)
                               seen = box.Text & "|" & String.Join("|", All(box).Select(Function(c) c.Text).Where(Function(t) t <> ""))
                               All(box).OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
-                          End Sub)
+                          End Sub, GetType(MetroFramework.Forms.MetroForm))
         Return seen
     End Function
 
-    Private Function All(parent As Control) As IEnumerable(Of Control)
+    Function All(parent As Control) As IEnumerable(Of Control)
         Dim found As New List(Of Control)
         For Each child As Control In parent.Controls
             found.Add(child)
