@@ -7,6 +7,21 @@ Partial Public Class Form1
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     ''' <summary>Address of the release notes that UpdateInfo shows.</summary>
     Public aboutnew As String = My.Settings.UpdateServer & "aboutnew.txt"
+
+    ''' <summary>
+    ''' Run once at start: a newer revision on the update server opens UpdateInfo; a network that is
+    ''' up but cannot reach the server opens restartt; with no network nothing is shown.
+    ''' </summary>
+    Sub CekPembaruan()
+        If Not NetworkInterface.GetIsNetworkAvailable() Then Exit Sub
+        Try
+            If New Net.WebClient().DownloadString(My.Settings.UpdateServer & "versi.txt").Trim() <> LabelVersi.Text Then
+                UpdateInfo.Show()
+            End If
+        Catch ex As Net.WebException
+            restartt.Show()
+        End Try
+    End Sub
     ''' <summary>
     ''' Enter here acts as Tab, moving focus to the next control in tab order. Boxes 10 to 17 repeat
     ''' this handler, so the order they step through follows each control's TabIndex.

@@ -154,6 +154,7 @@ Partial Public Class Form1
         ' Runs before the tooltips are set, so the saved timetable is already selected when the
         ' form first shows.
         StartIn()
+        CekPembaruan()
 
         ' Bell times are typed as HH:MM:SS. This matches the clock format that Timer1 writes to
         ' LabelJam.

@@ -1,5 +1,6 @@
 Imports System.Collections.Generic
 Imports System.Linq
+Imports System.Net
 Imports System.Reflection
 Imports System.Threading
 Imports Mono.Data.Sqlite
@@ -11,8 +12,36 @@ Module Ui
         Return Bel_Otomatis.My.MyProject.Forms.Form1
     End Function
 
-    ''' <summary>Runs body on a new STA thread against a fresh Database.mdb, then rethrows what failed.</summary>
+    ''' <summary>The update server's files, served on 127.0.0.1 where the program's UpdateServer setting points.</summary>
+    Public ReadOnly Served As New Dictionary(Of String, String)
+    Public Const Server As String = "http://127.0.0.1:8766/"
+    Private listener As HttpListener
+
+    Private Sub Serve()
+        listener = New HttpListener()
+        listener.Prefixes.Add(Server)
+        listener.Start()
+        Dim answering As New Thread(Sub()
+                                        While True
+                                            Dim context As HttpListenerContext = listener.GetContext()
+                                            Dim body As String = Nothing
+                                            context.Response.StatusCode = If(Served.TryGetValue(context.Request.Url.AbsolutePath.TrimStart("/"c), body), 200, 404)
+                                            Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(If(body, ""))
+                                            context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                                            context.Response.Close()
+                                        End While
+                                    End Sub) With {.IsBackground = True}
+        answering.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Runs body on a new STA thread against a fresh Database.mdb and an update server that holds the
+    ''' program's own revision, then rethrows what failed.
+    ''' </summary>
     Sub Run(body As Action)
+        If listener Is Nothing Then Serve()
+        Served("versi.txt") = "Rev. 20.08.17"
+        Bel_Otomatis.My.MySettings.Default("UpdateServer") = Server
         Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
         IO.File.Delete(IO.Path.Combine(folder, "Database.mdb"))
         Sql(IO.File.ReadAllText(IO.Path.Combine(folder, "Database.sql")))
@@ -28,6 +57,9 @@ Module Ui
                                          For Each open As Bel_Otomatis.Form1 In Application.OpenForms.OfType(Of Bel_Otomatis.Form1)().Concat({Form1()}).ToList()
                                              open.Dispose()
                                              GC.SuppressFinalize(open.NotifyIcon1)
+                                         Next
+                                         For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is Bel_Otomatis.UpdateInfo OrElse TypeOf f Is Bel_Otomatis.restartt).ToList()
+                                             other.Dispose()
                                          Next
                                      End Try
                                  End Sub)

@@ -41,8 +41,9 @@ Namespace MetroFramework
         ''' <summary>Shows message in a modal dialog over owner and returns the button chosen.</summary>
         Public Shared Function Show(owner As IWin32Window, message As String, title As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
             Using box As New Forms.MetroForm With {.Text = title, .Resizable = False, .MaximizeBox = False, .MinimizeBox = False,
-                                                   .ShowInTaskbar = False, .StartPosition = FormStartPosition.CenterParent,
-                                                   .ClientSize = New Size(420, 140)}
+                                                   .ShowInTaskbar = False, .StartPosition = FormStartPosition.CenterParent}
+                Dim text As Size = TextRenderer.MeasureText(message, box.Font)
+                box.ClientSize = New Size(Math.Max(420, text.Width + 40), text.Height + 80)
                 box.Controls.Add(New Label With {.Text = message, .Dock = DockStyle.Fill, .Padding = New Padding(16)})
                 Dim row As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 40, .FlowDirection = FlowDirection.RightToLeft}
                 Dim answers As DialogResult() = If(buttons = MessageBoxButtons.YesNo, {DialogResult.No, DialogResult.Yes}, {DialogResult.OK})
