@@ -1,7 +1,8 @@
 ' Stand-in for the MetroFramework UI library, which no package registry here serves. It holds only
 ' the types and members that Bel Otomatis uses, each on its Windows Forms counterpart: the controls
-' are the plain WinForms ones, Theme gives them the light or dark colours, and MetroMessageBox is a
-' small modal dialog. Style, UseSelectable and the scroll bar settings are kept but change nothing.
+' are the plain WinForms ones, Theme gives them the light or dark colours when the form loads, and
+' MetroMessageBox is a small modal dialog. Style, UseSelectable and the scroll bar settings are kept
+' but change nothing.
 
 Namespace MetroFramework
 
@@ -28,12 +29,25 @@ Namespace MetroFramework
         Bold
     End Enum
 
+    Public Interface IMetroThemed
+        Property Theme As MetroThemeStyle
+    End Interface
+
     Friend Module Themes
-        ''' <summary>Dark gives light text on a dark background; Light and Default the reverse.</summary>
-        Sub Apply(control As Control, theme As MetroThemeStyle)
-            Dim dark As Boolean = theme = MetroThemeStyle.Dark
-            control.BackColor = If(dark, Color.FromArgb(17, 17, 17), Color.White)
-            control.ForeColor = If(dark, Color.FromArgb(204, 204, 204), Color.Black)
+        ''' <summary>
+        ''' Gives control and the themed controls in it their colours: Dark light text on a dark
+        ''' background, Light the reverse; Default keeps the WinForms colours.
+        ''' </summary>
+        Sub Apply(control As Control)
+            Dim themed = TryCast(control, IMetroThemed)
+            If themed IsNot Nothing AndAlso themed.Theme <> MetroThemeStyle.Default Then
+                Dim dark As Boolean = themed.Theme = MetroThemeStyle.Dark
+                control.BackColor = If(dark, Color.FromArgb(17, 17, 17), Color.White)
+                control.ForeColor = If(dark, Color.FromArgb(204, 204, 204), Color.Black)
+            End If
+            For Each child As Control In control.Controls
+                Apply(child)
+            Next
         End Sub
     End Module
 
@@ -68,20 +82,16 @@ Namespace MetroFramework.Forms
 
     Public Class MetroForm
         Inherits Form
-        Private themeStyle As MetroThemeStyle
+        Implements IMetroThemed
 
         Public Property Style As MetroColorStyle
         Public Property TextAlign As MetroFormTextAlign
+        Public Property Theme As MetroThemeStyle Implements IMetroThemed.Theme
 
-        Public Property Theme As MetroThemeStyle
-            Get
-                Return themeStyle
-            End Get
-            Set(value As MetroThemeStyle)
-                themeStyle = value
-                Themes.Apply(Me, value)
-            End Set
-        End Property
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            Themes.Apply(Me)
+            MyBase.OnLoad(e)
+        End Sub
 
         Public Property Resizable As Boolean
             Get
@@ -99,114 +109,60 @@ Namespace MetroFramework.Controls
 
     Public Class MetroButton
         Inherits Button
-        Private themeStyle As MetroThemeStyle
+        Implements IMetroThemed
         Public Property Style As MetroColorStyle
         Public Property UseSelectable As Boolean
-
-        Public Property Theme As MetroThemeStyle
-            Get
-                Return themeStyle
-            End Get
-            Set(value As MetroThemeStyle)
-                themeStyle = value
-                Themes.Apply(Me, value)
-            End Set
-        End Property
+        Public Property Theme As MetroThemeStyle Implements IMetroThemed.Theme
     End Class
 
     Public Class MetroTextBox
         Inherits TextBox
-        Private themeStyle As MetroThemeStyle
+        Implements IMetroThemed
         Public Property Style As MetroColorStyle
         Public Property UseSelectable As Boolean
         Public Property FontSize As MetroTextBoxSize
-
-        Public Property Theme As MetroThemeStyle
-            Get
-                Return themeStyle
-            End Get
-            Set(value As MetroThemeStyle)
-                themeStyle = value
-                Themes.Apply(Me, value)
-            End Set
-        End Property
+        Public Property Theme As MetroThemeStyle Implements IMetroThemed.Theme
     End Class
 
     ''' <summary>Picks from its list only: setting Text to an item's text selects that item.</summary>
     Public Class MetroComboBox
         Inherits ComboBox
-        Private themeStyle As MetroThemeStyle
+        Implements IMetroThemed
         Public Property Style As MetroColorStyle
         Public Property UseSelectable As Boolean
         Public Property UseStyleColors As Boolean
+        Public Property Theme As MetroThemeStyle Implements IMetroThemed.Theme
 
         Public Sub New()
             DropDownStyle = ComboBoxStyle.DropDownList
         End Sub
-
-        Public Property Theme As MetroThemeStyle
-            Get
-                Return themeStyle
-            End Get
-            Set(value As MetroThemeStyle)
-                themeStyle = value
-                Themes.Apply(Me, value)
-            End Set
-        End Property
     End Class
 
     Public Class MetroLabel
         Inherits Label
-        Private themeStyle As MetroThemeStyle
+        Implements IMetroThemed
         Public Property FontWeight As MetroLabelWeight
-
-        Public Property Theme As MetroThemeStyle
-            Get
-                Return themeStyle
-            End Get
-            Set(value As MetroThemeStyle)
-                themeStyle = value
-                Themes.Apply(Me, value)
-            End Set
-        End Property
+        Public Property Theme As MetroThemeStyle Implements IMetroThemed.Theme
     End Class
 
     Public Class MetroTabControl
         Inherits TabControl
-        Private themeStyle As MetroThemeStyle
+        Implements IMetroThemed
         Public Property Style As MetroColorStyle
         Public Property UseSelectable As Boolean
-
-        Public Property Theme As MetroThemeStyle
-            Get
-                Return themeStyle
-            End Get
-            Set(value As MetroThemeStyle)
-                themeStyle = value
-                Themes.Apply(Me, value)
-            End Set
-        End Property
+        Public Property Theme As MetroThemeStyle Implements IMetroThemed.Theme
     End Class
 
     Public Class MetroTabPage
         Inherits TabPage
-        Private themeStyle As MetroThemeStyle
+        Implements IMetroThemed
         Public Property HorizontalScrollbarBarColor As Boolean
         Public Property HorizontalScrollbarHighlightOnWheel As Boolean
         Public Property HorizontalScrollbarSize As Integer
         Public Property VerticalScrollbarBarColor As Boolean
         Public Property VerticalScrollbarHighlightOnWheel As Boolean
         Public Property VerticalScrollbarSize As Integer
-
-        Public Property Theme As MetroThemeStyle
-            Get
-                Return themeStyle
-            End Get
-            Set(value As MetroThemeStyle)
-                themeStyle = value
-                Themes.Apply(Me, value)
-            End Set
-        End Property
+        Public Property Theme As MetroThemeStyle Implements IMetroThemed.Theme
     End Class
 
 End Namespace
