@@ -10,16 +10,17 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Run once at start: a newer revision on the update server opens UpdateInfo; a network that is
-    ''' up but cannot reach the server opens restartt; with no network nothing is shown.
+    ''' up but cannot reach the server opens restartt; with no network nothing is shown. Either is
+    ''' owned by this window, so that it stays above it.
     ''' </summary>
     Sub CekPembaruan()
         If Not NetworkInterface.GetIsNetworkAvailable() Then Exit Sub
         Try
             If New Net.WebClient().DownloadString(My.Settings.UpdateServer & "versi.txt").Trim() <> LabelVersi.Text Then
-                UpdateInfo.Show()
+                UpdateInfo.Show(Me)
             End If
         Catch ex As Net.WebException
-            restartt.Show()
+            restartt.Show(Me)
         End Try
     End Sub
     ''' <summary>

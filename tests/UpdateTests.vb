@@ -11,9 +11,12 @@ Public Class UpdateTests
         Ui.Run(Sub()
                    Ui.Served("versi.txt") = "Rev. 20.12.15" & vbLf
                    Ui.Served("aboutnew.txt") = "Jadwal dipilih otomatis."
-                   Ui.Form1().Show()
+                   Dim form = Ui.Form1()
+                   form.Show()
                    Dim notice = DirectCast(Opened("UpdateInfo"), Bel_Otomatis.UpdateInfo)
                    Assert.Equal("Jadwal dipilih otomatis.", notice.TextBox1.Text)
+                   ' Owned by the main window, so that the notice stays above it.
+                   Assert.Same(form, notice.Owner)
                    Assert.Null(Opened("restartt"))
                End Sub)
     End Sub
@@ -32,8 +35,9 @@ Public Class UpdateTests
     Public Sub AnUnreachableServerOffersTheRestart()
         Ui.Run(Sub()
                    Bel_Otomatis.My.MySettings.Default("UpdateServer") = "http://127.0.0.1:1/"
-                   Ui.Form1().Show()
-                   Assert.NotNull(Opened("restartt"))
+                   Dim form = Ui.Form1()
+                   form.Show()
+                   Assert.Same(form, Opened("restartt").Owner)
                    Assert.Null(Opened("UpdateInfo"))
                End Sub)
     End Sub

@@ -52,10 +52,13 @@ Namespace MetroFramework
     End Module
 
     Public NotInheritable Class MetroMessageBox
-        ''' <summary>Shows message in a modal dialog over owner and returns the button chosen.</summary>
+        ''' <summary>
+        ''' Shows message in a modal dialog centred over owner, but inside owner's screen, and returns the
+        ''' button chosen.
+        ''' </summary>
         Public Shared Function Show(owner As IWin32Window, message As String, title As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
             Using box As New Forms.MetroForm With {.Text = title, .Resizable = False, .MaximizeBox = False, .MinimizeBox = False,
-                                                   .ShowInTaskbar = False, .StartPosition = FormStartPosition.CenterParent}
+                                                   .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual}
                 Dim text As Size = TextRenderer.MeasureText(message, box.Font)
                 box.ClientSize = New Size(Math.Max(420, text.Width + 40), text.Height + 80)
                 box.Controls.Add(New Label With {.Text = message, .Dock = DockStyle.Fill, .Padding = New Padding(16)})
@@ -65,6 +68,10 @@ Namespace MetroFramework
                     row.Controls.Add(New Button With {.Text = answer.ToString(), .DialogResult = answer})
                 Next
                 box.Controls.Add(row)
+                Dim parent As Control = Control.FromHandle(owner.Handle)
+                Dim area As Rectangle = Screen.FromControl(parent).WorkingArea
+                box.Location = New Point(Math.Max(area.Left, Math.Min(area.Right - box.Width, parent.Left + (parent.Width - box.Width) \ 2)),
+                                         Math.Max(area.Top, Math.Min(area.Bottom - box.Height, parent.Top + (parent.Height - box.Height) \ 2)))
                 Return box.ShowDialog(owner)
             End Using
         End Function
