@@ -533,12 +533,14 @@ Partial Public Class Form1
             My.Computer.Audio.Play(dr.Item(tmx))
             conn.Close()
         Else
+            conn.Close()
             Exit Sub
         End If
         ' This line stops the normal path from falling through into the error message under label
         ' a.
         Exit Sub
 a:
+        conn.Close()
         MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
 
@@ -568,10 +570,12 @@ a:
             My.Computer.Audio.Play(dr.Item(tmx))
             conn.Close()
         Else
+            conn.Close()
             Exit Sub
         End If
         Exit Sub
 a:
+        conn.Close()
         MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
 

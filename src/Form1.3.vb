@@ -63,13 +63,14 @@ Partial Public Class Form1
             ' The j3 cell of that row is taken as the path of the tone file. Audio.Play starts it
             ' in the background, so this line returns while the bell is still sounding.
             My.Computer.Audio.Play(dr(jam2))
-            ' The close comes after dr(jam2) is read, because the reader needs its connection open
-            ' to return the value.
-            conn.Close()
         End If
+        ' The close comes after dr(jam2) is read, because the reader needs its connection open
+        ' to return the value. Closing the connection also closes the reader, on every way out.
+        conn.Close()
         ' Without this exit, a bell that played would fall through into the warning below.
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -94,10 +95,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label4.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam3))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -121,10 +123,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label5.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam4))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -148,10 +151,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label6.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam5))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -175,10 +179,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label7.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam6))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -202,10 +207,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label8.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam7))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -229,10 +235,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label9.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam8))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -256,10 +263,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label10.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam9))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -283,10 +291,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label11.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam10))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -310,10 +319,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label12.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam11))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -337,10 +347,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label13.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam12))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -364,10 +375,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label14.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam13))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -392,10 +404,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label15.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam14))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -420,10 +433,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label16.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam15))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
@@ -447,10 +461,11 @@ tmpl2:
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label17.Text & "", ToolTipIcon.Info)
             My.Computer.Audio.Play(dr(jam16))
-            conn.Close()
         End If
+        conn.Close()
         Exit Sub
 tmpl2:
+        conn.Close()
         MetroFramework.MetroMessageBox.Show(Me, "Tidak dapat menemukan Nada Bell", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 

@@ -28,71 +28,77 @@ Partial Public Class Form1
     Sub TampilkanJadwal()
         koneksi()
         Dim strSql As String
-        ' The table name comes from the selected timetable. Stripping "]" keeps the whole text
-        ' inside the bracketed identifier, so a name cannot end it early.
-        strSql = " select * from [" & MetroComboBox1.Text.Replace("]", "") & "]"
-        cmd = New OleDbCommand(strSql, conn)
-        dr = cmd.ExecuteReader()
-        ' Only the first row is read, so each timetable table is expected to hold a single row
-        ' with columns j1 to j17, one bell time per period.
-        dr.Read()
+        Try
+            ' The table name comes from the selected timetable. Stripping "]" keeps the whole text
+            ' inside the bracketed identifier, so a name cannot end it early.
+            strSql = " select * from [" & MetroComboBox1.Text.Replace("]", "") & "]"
+            cmd = New OleDbCommand(strSql, conn)
+            dr = cmd.ExecuteReader()
+            ' Only the first row is read, so each timetable table is expected to hold a single row
+            ' with columns j1 to j17, one bell time per period.
+            dr.Read()
 
-        ' HasRows is false for an empty table, and then the seventeen time boxes keep whatever
-        ' they showed before.
-        If dr.HasRows Then
-            MetroTextBox1.Text = dr.Item("j1")
-            MetroTextBox2.Text = dr.Item("j2")
-            MetroTextBox3.Text = dr.Item("j3")
-            MetroTextBox4.Text = dr.Item("j4")
-            MetroTextBox5.Text = dr.Item("j5")
-            MetroTextBox6.Text = dr.Item("j6")
-            MetroTextBox7.Text = dr.Item("j7")
-            MetroTextBox8.Text = dr.Item("j8")
-            MetroTextBox9.Text = dr.Item("j9")
-            MetroTextBox10.Text = dr.Item("j10")
-            MetroTextBox11.Text = dr.Item("j11")
-            MetroTextBox12.Text = dr.Item("j12")
-            MetroTextBox13.Text = dr.Item("j13")
-            MetroTextBox14.Text = dr.Item("j14")
-            MetroTextBox15.Text = dr.Item("j15")
-            MetroTextBox16.Text = dr.Item("j16")
-            MetroTextBox17.Text = dr.Item("j17")
-        End If
-        conn.Close()
+            ' HasRows is false for an empty table, and then the seventeen time boxes keep whatever
+            ' they showed before.
+            If dr.HasRows Then
+                MetroTextBox1.Text = dr.Item("j1")
+                MetroTextBox2.Text = dr.Item("j2")
+                MetroTextBox3.Text = dr.Item("j3")
+                MetroTextBox4.Text = dr.Item("j4")
+                MetroTextBox5.Text = dr.Item("j5")
+                MetroTextBox6.Text = dr.Item("j6")
+                MetroTextBox7.Text = dr.Item("j7")
+                MetroTextBox8.Text = dr.Item("j8")
+                MetroTextBox9.Text = dr.Item("j9")
+                MetroTextBox10.Text = dr.Item("j10")
+                MetroTextBox11.Text = dr.Item("j11")
+                MetroTextBox12.Text = dr.Item("j12")
+                MetroTextBox13.Text = dr.Item("j13")
+                MetroTextBox14.Text = dr.Item("j14")
+                MetroTextBox15.Text = dr.Item("j15")
+                MetroTextBox16.Text = dr.Item("j16")
+                MetroTextBox17.Text = dr.Item("j17")
+            End If
+        Finally
+            conn.Close()
+        End Try
     End Sub
 
     Sub TampilkanLabel()
         koneksi()
         Dim strSql As String
-        ' Captions live in a sibling table named "Label " plus the timetable name. For example,
-        ' timetable "Ujian" reads its captions from [Label Ujian].
-        strSql = " select * from [Label " & MetroComboBox1.Text.Replace("]", "") & "]"
-        cmd = New OleDbCommand(strSql, conn)
-        dr = cmd.ExecuteReader()
-        dr.Read()
+        Try
+            ' Captions live in a sibling table named "Label " plus the timetable name. For example,
+            ' timetable "Ujian" reads its captions from [Label Ujian].
+            strSql = " select * from [Label " & MetroComboBox1.Text.Replace("]", "") & "]"
+            cmd = New OleDbCommand(strSql, conn)
+            dr = cmd.ExecuteReader()
+            dr.Read()
 
-        ' Columns l1 to l17 fill Label1 to Label17 in the same order as j1 to j17. A period's
-        ' caption and its time therefore share the same number.
-        If dr.HasRows Then
-            Label1.Text = dr.Item("l1")
-            Label2.Text = dr.Item("l2")
-            Label3.Text = dr.Item("l3")
-            Label4.Text = dr.Item("l4")
-            Label5.Text = dr.Item("l5")
-            Label6.Text = dr.Item("l6")
-            Label7.Text = dr.Item("l7")
-            Label8.Text = dr.Item("l8")
-            Label9.Text = dr.Item("l9")
-            Label10.Text = dr.Item("l10")
-            Label11.Text = dr.Item("l11")
-            Label12.Text = dr.Item("l12")
-            Label13.Text = dr.Item("l13")
-            Label14.Text = dr.Item("l14")
-            Label15.Text = dr.Item("l15")
-            Label16.Text = dr.Item("l16")
-            Label17.Text = dr.Item("l17")
-        End If
-        conn.Close()
+            ' Columns l1 to l17 fill Label1 to Label17 in the same order as j1 to j17. A period's
+            ' caption and its time therefore share the same number.
+            If dr.HasRows Then
+                Label1.Text = dr.Item("l1")
+                Label2.Text = dr.Item("l2")
+                Label3.Text = dr.Item("l3")
+                Label4.Text = dr.Item("l4")
+                Label5.Text = dr.Item("l5")
+                Label6.Text = dr.Item("l6")
+                Label7.Text = dr.Item("l7")
+                Label8.Text = dr.Item("l8")
+                Label9.Text = dr.Item("l9")
+                Label10.Text = dr.Item("l10")
+                Label11.Text = dr.Item("l11")
+                Label12.Text = dr.Item("l12")
+                Label13.Text = dr.Item("l13")
+                Label14.Text = dr.Item("l14")
+                Label15.Text = dr.Item("l15")
+                Label16.Text = dr.Item("l16")
+                Label17.Text = dr.Item("l17")
+            End If
+        Finally
+            conn.Close()
+        End Try
     End Sub
 
 

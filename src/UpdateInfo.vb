@@ -22,6 +22,8 @@ Public Class UpdateInfo
         ' a failed request throws here.
         Dim reader As StreamReader = New StreamReader(client.OpenRead(read))
         source = reader.ReadToEnd()
+        reader.Close()
+        client.Dispose()
 
         TextBox1.Text = source
 
