@@ -41,17 +41,16 @@ Partial Public Class Form1
     ''' with Label3. Each of p4 to p17 repeats these steps with column jN and LabelN for its own N.
     ''' </summary>
     Sub p3()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         ' From here on, any error jumps to the warning at tmpl2, for example a missing table, a
         ' missing j3 column or a tone file that cannot be played. The koneksi call above runs
         ' before this handler is set, so its errors are not caught here.
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam2 As String = "j3"
+        Dim strSql As String
         ' The table name is "Nada " followed by the selected schedule, so choosing "Senin" queries
         ' [Nada Senin]. Any "]" is removed because it would close the bracketed name early.
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         ' Only the first row of the table is used. On an empty table HasRows is False, so nothing
         ' plays and no warning is shown.
@@ -62,9 +61,9 @@ Partial Public Class Form1
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label3.Text & "", ToolTipIcon.Info)
             ' The j3 cell of that row is taken as the path of the tone file. Audio.Play starts it
             ' in the background, so this line returns while the bell is still sounding.
-            My.Computer.Audio.Play(dr(jam2))
+            My.Computer.Audio.Play(dr("j3"))
         End If
-        ' The close comes after dr(jam2) is read, because the reader needs its connection open
+        ' The close comes after dr("j3") is read, because the reader needs its connection open
         ' to return the value. Closing the connection also closes the reader, on every way out.
         conn.Close()
         ' Without this exit, a bell that played would fall through into the warning below.
@@ -83,18 +82,17 @@ tmpl2:
     ''' Same steps as p3, using column j4 and Label4.
     ''' </summary>
     Sub p4()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam3 As String = "j4"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label4.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam3))
+            My.Computer.Audio.Play(dr("j4"))
         End If
         conn.Close()
         Exit Sub
@@ -111,18 +109,17 @@ tmpl2:
     ''' Same steps as p3, using column j5 and Label5.
     ''' </summary>
     Sub p5()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam4 As String = "j5"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label5.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam4))
+            My.Computer.Audio.Play(dr("j5"))
         End If
         conn.Close()
         Exit Sub
@@ -139,18 +136,17 @@ tmpl2:
     ''' Same steps as p3, using column j6 and Label6.
     ''' </summary>
     Sub p6()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam5 As String = "j6"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label6.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam5))
+            My.Computer.Audio.Play(dr("j6"))
         End If
         conn.Close()
         Exit Sub
@@ -167,18 +163,17 @@ tmpl2:
     ''' Same steps as p3, using column j7 and Label7.
     ''' </summary>
     Sub p7()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam6 As String = "j7"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label7.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam6))
+            My.Computer.Audio.Play(dr("j7"))
         End If
         conn.Close()
         Exit Sub
@@ -195,18 +190,17 @@ tmpl2:
     ''' Same steps as p3, using column j8 and Label8.
     ''' </summary>
     Sub p8()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam7 As String = "j8"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label8.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam7))
+            My.Computer.Audio.Play(dr("j8"))
         End If
         conn.Close()
         Exit Sub
@@ -223,18 +217,17 @@ tmpl2:
     ''' Same steps as p3, using column j9 and Label9.
     ''' </summary>
     Sub p9()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam8 As String = "j9"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label9.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam8))
+            My.Computer.Audio.Play(dr("j9"))
         End If
         conn.Close()
         Exit Sub
@@ -251,18 +244,17 @@ tmpl2:
     ''' Same steps as p3, using column j10 and Label10.
     ''' </summary>
     Sub p10()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam9 As String = "j10"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label10.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam9))
+            My.Computer.Audio.Play(dr("j10"))
         End If
         conn.Close()
         Exit Sub
@@ -279,18 +271,17 @@ tmpl2:
     ''' Same steps as p3, using column j11 and Label11.
     ''' </summary>
     Sub p11()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam10 As String = "j11"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label11.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam10))
+            My.Computer.Audio.Play(dr("j11"))
         End If
         conn.Close()
         Exit Sub
@@ -307,18 +298,17 @@ tmpl2:
     ''' Same steps as p3, using column j12 and Label12.
     ''' </summary>
     Sub p12()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam11 As String = "j12"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label12.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam11))
+            My.Computer.Audio.Play(dr("j12"))
         End If
         conn.Close()
         Exit Sub
@@ -335,18 +325,17 @@ tmpl2:
     ''' Same steps as p3, using column j13 and Label13.
     ''' </summary>
     Sub p13()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam12 As String = "j13"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label13.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam12))
+            My.Computer.Audio.Play(dr("j13"))
         End If
         conn.Close()
         Exit Sub
@@ -363,18 +352,17 @@ tmpl2:
     ''' Same steps as p3, using column j14 and Label14.
     ''' </summary>
     Sub p14()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam13 As String = "j14"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label14.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam13))
+            My.Computer.Audio.Play(dr("j14"))
         End If
         conn.Close()
         Exit Sub
@@ -392,18 +380,17 @@ tmpl2:
     ''' Same steps as p3, using column j15 and Label15.
     ''' </summary>
     Sub p15()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam14 As String = "j15"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label15.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam14))
+            My.Computer.Audio.Play(dr("j15"))
         End If
         conn.Close()
         Exit Sub
@@ -421,18 +408,17 @@ tmpl2:
     ''' Same steps as p3, using column j16 and Label16.
     ''' </summary>
     Sub p16()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam15 As String = "j16"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label16.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam15))
+            My.Computer.Audio.Play(dr("j16"))
         End If
         conn.Close()
         Exit Sub
@@ -449,18 +435,17 @@ tmpl2:
     ''' Same steps as p3, using column j17 and Label17.
     ''' </summary>
     Sub p17()
-        Call Bel_Otomatis.Module1.koneksi()
+        Call koneksi()
         On Error GoTo tmpl2
-        Dim tutup As String
-        Dim jam16 As String = "j17"
-        tutup = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
-        cmd = New OleDbCommand(tutup, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " + MetroComboBox1.Text.Replace("]", "") + "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
 
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label17.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr(jam16))
+            My.Computer.Audio.Play(dr("j17"))
         End If
         conn.Close()
         Exit Sub

@@ -512,13 +512,10 @@ Partial Public Class Form1
         ' From here on, any failure goes to label a and shows the same "not found" message. That
         ' covers a missing table or column, an empty cell, a missing file and an unreadable file.
         On Error GoTo a
-        Dim qms As String
-        Dim tmx As String
-        tmx = "j1"
-
+        Dim strSql As String
         ' The whole table is selected, but only the first row returned is used.
-        qms = " select * from [Nada " & MetroComboBox1.Text & "]"
-        cmd = New OleDbCommand(qms, conn)
+        strSql = " select * from [Nada " & MetroComboBox1.Text & "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         ' Read must come before dr.Item. If the table is empty, HasRows is False and the method
         ' returns with no notice and no sound.
@@ -530,7 +527,7 @@ Partial Public Class Form1
             ' dr.Item returns an Object that is converted to the path string. A DBNull cell fails
             ' that conversion and jumps to label a. Play runs in the background and returns at
             ' once, so the connection closes while the sound is still playing.
-            My.Computer.Audio.Play(dr.Item(tmx))
+            My.Computer.Audio.Play(dr.Item("j1"))
             conn.Close()
         Else
             conn.Close()
@@ -558,16 +555,14 @@ a:
     Sub p2()
         Call koneksi()
         On Error GoTo a
-        Dim qms As String
-        Dim tmx As String
-        tmx = "j2"
-        qms = " select * from [Nada " & MetroComboBox1.Text & "]"
-        cmd = New OleDbCommand(qms, conn)
+        Dim strSql As String
+        strSql = " select * from [Nada " & MetroComboBox1.Text & "]"
+        cmd = New OleDbCommand(strSql, conn)
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
             NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label2.Text & "", ToolTipIcon.Info)
-            My.Computer.Audio.Play(dr.Item(tmx))
+            My.Computer.Audio.Play(dr.Item("j2"))
             conn.Close()
         Else
             conn.Close()
