@@ -459,15 +459,12 @@ tmpl2:
     ''' here land on the same form that ShowDialog then shows.
     ''' </summary>
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
-        ' Form2.Label1 receives the key of the clicked label, "L1" here. Each label handler passes
-        ' its own key, up to "L17".
-        Dim tutup As String = "L1"
-        Dim text As String
         ' With Label1 showing "Jam 1" and schedule "Senin", the title reads: Ubah teks ''Jam 1'' (
         ' Senin ). Each "''" is two single quotes, not one double quote.
-        text = "Ubah teks " & "''" & Label1.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label1.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        ' Form2.Label1 receives the key of the clicked label, "L1" here. Each label handler passes
+        ' its own key, up to "L17".
+        Form2.Label1.Text = "L1"
         Form2.MetroTextBox1.Text = Label1.Text
         ' Selecting all of the current text lets a typed name replace it at once.
         Form2.MetroTextBox1.SelectAll()
@@ -479,11 +476,8 @@ tmpl2:
     ''' Same as Label1_Click for Label2, with key "L2".
     ''' </summary>
     Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
-        Dim tutup As String = "L2"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label2.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label2.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L2"
         Form2.MetroTextBox1.Text = Label2.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -493,11 +487,8 @@ tmpl2:
     ''' Same as Label1_Click for Label3, with key "L3".
     ''' </summary>
     Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
-        Dim tutup As String = "L3"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label3.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label3.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L3"
         Form2.MetroTextBox1.Text = Label3.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -507,11 +498,8 @@ tmpl2:
     ''' Same as Label1_Click for Label4, with key "L4".
     ''' </summary>
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
-        Dim tutup As String = "L4"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label4.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label4.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L4"
         Form2.MetroTextBox1.Text = Label4.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -521,11 +509,8 @@ tmpl2:
     ''' Same as Label1_Click for Label5, with key "L5".
     ''' </summary>
     Private Sub Label5_Click(sender As Object, e As EventArgs) Handles Label5.Click
-        Dim tutup As String = "L5"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label5.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label5.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L5"
         Form2.MetroTextBox1.Text = Label5.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -535,11 +520,8 @@ tmpl2:
     ''' Same as Label1_Click for Label6, with key "L6".
     ''' </summary>
     Private Sub Label6_Click(sender As Object, e As EventArgs) Handles Label6.Click
-        Dim tutup As String = "L6"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label6.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label6.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L6"
         Form2.MetroTextBox1.Text = Label6.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -549,11 +531,8 @@ tmpl2:
     ''' Same as Label1_Click for Label7, with key "L7".
     ''' </summary>
     Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click
-        Dim tutup As String = "L7"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label7.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label7.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L7"
         Form2.MetroTextBox1.Text = Label7.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -563,11 +542,8 @@ tmpl2:
     ''' Same as Label1_Click for Label8, with key "L8".
     ''' </summary>
     Private Sub Label8_Click(sender As Object, e As EventArgs) Handles Label8.Click
-        Dim tutup As String = "L8"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label8.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label8.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L8"
         Form2.MetroTextBox1.Text = Label8.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -577,11 +553,8 @@ tmpl2:
     ''' Same as Label1_Click for Label9, with key "L9".
     ''' </summary>
     Private Sub Label9_Click(sender As Object, e As EventArgs) Handles Label9.Click
-        Dim tutup As String = "L9"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label9.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label9.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L9"
         Form2.MetroTextBox1.Text = Label9.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -591,11 +564,8 @@ tmpl2:
     ''' Same as Label1_Click for Label10, with key "L10".
     ''' </summary>
     Private Sub Label10_Click(sender As Object, e As EventArgs) Handles Label10.Click
-        Dim tutup As String = "L10"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label10.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label10.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L10"
         Form2.MetroTextBox1.Text = Label10.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -605,11 +575,8 @@ tmpl2:
     ''' Same as Label1_Click for Label11, with key "L11".
     ''' </summary>
     Private Sub Label11_Click(sender As Object, e As EventArgs) Handles Label11.Click
-        Dim tutup As String = "L11"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label11.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label11.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L11"
         Form2.MetroTextBox1.Text = Label11.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -619,11 +586,8 @@ tmpl2:
     ''' Same as Label1_Click for Label12, with key "L12".
     ''' </summary>
     Private Sub Label12_Click(sender As Object, e As EventArgs) Handles Label12.Click
-        Dim tutup As String = "L12"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label12.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label12.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L12"
         Form2.MetroTextBox1.Text = Label12.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -633,11 +597,8 @@ tmpl2:
     ''' Same as Label1_Click for Label13, with key "L13".
     ''' </summary>
     Private Sub Label13_Click(sender As Object, e As EventArgs) Handles Label13.Click
-        Dim tutup As String = "L13"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label13.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label13.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L13"
         Form2.MetroTextBox1.Text = Label13.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -647,11 +608,8 @@ tmpl2:
     ''' Same as Label1_Click for Label14, with key "L14".
     ''' </summary>
     Private Sub Label14_Click(sender As Object, e As EventArgs) Handles Label14.Click
-        Dim tutup As String = "L14"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label14.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label14.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L14"
         Form2.MetroTextBox1.Text = Label14.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -661,11 +619,8 @@ tmpl2:
     ''' Same as Label1_Click for Label15, with key "L15".
     ''' </summary>
     Private Sub Label15_Click(sender As Object, e As EventArgs) Handles Label15.Click
-        Dim tutup As String = "L15"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label15.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label15.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L15"
         Form2.MetroTextBox1.Text = Label15.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -675,11 +630,8 @@ tmpl2:
     ''' Same as Label1_Click for Label16, with key "L16".
     ''' </summary>
     Private Sub Label16_Click(sender As Object, e As EventArgs) Handles Label16.Click
-        Dim tutup As String = "L16"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label16.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label16.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L16"
         Form2.MetroTextBox1.Text = Label16.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
@@ -689,11 +641,8 @@ tmpl2:
     ''' Same as Label1_Click for Label17, with key "L17".
     ''' </summary>
     Private Sub Label17_Click(sender As Object, e As EventArgs) Handles Label17.Click
-        Dim tutup As String = "L17"
-        Dim text As String
-        text = "Ubah teks " & "''" & Label17.Text & "''" & " ( " & MetroComboBox1.Text & " )"
-        Form2.Text = text
-        Form2.Label1.Text = tutup
+        Form2.Text = "Ubah teks " & "''" & Label17.Text & "''" & " ( " & MetroComboBox1.Text & " )"
+        Form2.Label1.Text = "L17"
         Form2.MetroTextBox1.Text = Label17.Text
         Form2.MetroTextBox1.SelectAll()
         Form2.ShowDialog()
