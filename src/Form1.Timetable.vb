@@ -180,8 +180,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MetroButton1.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j1"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
@@ -192,7 +190,7 @@ Partial Public Class Form1
             ' an existing "Nada <profile>" table. Only the file path is a parameter. With no WHERE
             ' clause, every row of that table gets the path, which keeps whichever row p1 to p17
             ' read in step.
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j1=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -205,14 +203,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton3_Click(sender As Object, e As EventArgs) Handles MetroButton3.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j2"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j2=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -223,14 +219,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton5_Click(sender As Object, e As EventArgs) Handles MetroButton5.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j3"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j3=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -241,14 +235,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton7_Click(sender As Object, e As EventArgs) Handles MetroButton7.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j4"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j4=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -263,14 +255,12 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub MetroButton11_Click(sender As Object, e As EventArgs) Handles MetroButton11.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j6"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j6=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -284,14 +274,12 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub MetroButton9_Click(sender As Object, e As EventArgs) Handles MetroButton9.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j5"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j5=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -302,14 +290,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton13_Click(sender As Object, e As EventArgs) Handles MetroButton13.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j7"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j7=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -320,14 +306,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton15_Click(sender As Object, e As EventArgs) Handles MetroButton15.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j8"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j8=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -342,14 +326,12 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub MetroButton21_Click(sender As Object, e As EventArgs) Handles MetroButton21.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j11"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j11=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -360,14 +342,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton17_Click(sender As Object, e As EventArgs) Handles MetroButton17.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j9"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j9=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -378,14 +358,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton19_Click(sender As Object, e As EventArgs) Handles MetroButton19.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j10"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j10=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -396,14 +374,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton23_Click(sender As Object, e As EventArgs) Handles MetroButton23.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j12"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j12=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -414,14 +390,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton25_Click(sender As Object, e As EventArgs) Handles MetroButton25.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j13"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j13=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -432,14 +406,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton27_Click(sender As Object, e As EventArgs) Handles MetroButton27.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j14"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j14=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -450,14 +422,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton29_Click(sender As Object, e As EventArgs) Handles MetroButton29.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j15"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j15=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -468,14 +438,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton31_Click(sender As Object, e As EventArgs) Handles MetroButton31.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j16"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j16=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
@@ -486,14 +454,12 @@ Partial Public Class Form1
 
     Private Sub MetroButton33_Click(sender As Object, e As EventArgs) Handles MetroButton33.Click
         Call koneksi()
-        Dim bella As String
-        bella = "j17"
         Dim browse As OpenFileDialog = New OpenFileDialog
         browse.InitialDirectory = "C:\Bell Sekolah\Sound"
         browse.Filter = "Audio|*.wav"
         If browse.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call koneksi()
-            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set " & bella & "=?", conn)
+            cmd = New OleDbCommand("update [Nada " & MetroComboBox1.Text & "] set j17=?", conn)
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
