@@ -25,7 +25,7 @@ Partial Class Form2
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
         Me.Label1 = New System.Windows.Forms.Label()
         Me.MetroTextBox1 = New MetroFramework.Controls.MetroTextBox()
-        Me.ButtonMixer = New MetroFramework.Controls.MetroButton()
+        Me.ButtonTerapkan = New MetroFramework.Controls.MetroButton()
         Me.SuspendLayout()
         '
         'Label1
@@ -55,25 +55,25 @@ Partial Class Form2
         Me.MetroTextBox1.Theme = MetroFramework.MetroThemeStyle.Light
         Me.MetroTextBox1.UseSelectable = True
         '
-        'ButtonMixer
+        'ButtonTerapkan
         '
-        Me.ButtonMixer.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonMixer.Location = New System.Drawing.Point(277, 79)
-        Me.ButtonMixer.Name = "ButtonMixer"
-        Me.ButtonMixer.Size = New System.Drawing.Size(88, 26)
-        Me.ButtonMixer.Style = MetroFramework.MetroColorStyle.Green
-        Me.ButtonMixer.TabIndex = 3
-        Me.ButtonMixer.TabStop = False
-        Me.ButtonMixer.Text = "Terapkan"
-        Me.ButtonMixer.Theme = MetroFramework.MetroThemeStyle.Light
-        Me.ButtonMixer.UseSelectable = True
+        Me.ButtonTerapkan.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonTerapkan.Location = New System.Drawing.Point(277, 79)
+        Me.ButtonTerapkan.Name = "ButtonTerapkan"
+        Me.ButtonTerapkan.Size = New System.Drawing.Size(88, 26)
+        Me.ButtonTerapkan.Style = MetroFramework.MetroColorStyle.Green
+        Me.ButtonTerapkan.TabIndex = 3
+        Me.ButtonTerapkan.TabStop = False
+        Me.ButtonTerapkan.Text = "Terapkan"
+        Me.ButtonTerapkan.Theme = MetroFramework.MetroThemeStyle.Light
+        Me.ButtonTerapkan.UseSelectable = True
         '
         'Form2
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(404, 154)
-        Me.Controls.Add(Me.ButtonMixer)
+        Me.Controls.Add(Me.ButtonTerapkan)
         Me.Controls.Add(Me.MetroTextBox1)
         Me.Controls.Add(Me.Label1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -91,5 +91,5 @@ Partial Class Form2
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents MetroTextBox1 As MetroFramework.Controls.MetroTextBox
-    Friend WithEvents ButtonMixer As MetroFramework.Controls.MetroButton
+    Friend WithEvents ButtonTerapkan As MetroFramework.Controls.MetroButton
 End Class

@@ -40,7 +40,7 @@ Public Class Form2
     End Sub
 
 
-    Private Sub ButtonMixer_Click(sender As Object, e As EventArgs) Handles ButtonMixer.Click
+    Private Sub ButtonTerapkan_Click(sender As Object, e As EventArgs) Handles ButtonTerapkan.Click
         If MetroTextBox1.Text = "" Then
             MetroFramework.MetroMessageBox.Show(Me, "Tidak boleh kosong!", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else

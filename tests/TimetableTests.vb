@@ -62,7 +62,7 @@ Public Class TimetableTests
                    Ui.WhenModal(Sub() Ui.Raise(form.Label17, "OnClick", EventArgs.Empty),
                                 Sub(dialog)
                                     DirectCast(dialog, Bel_Otomatis.Form2).MetroTextBox1.Text = "Pulang"
-                                    DirectCast(dialog, Bel_Otomatis.Form2).ButtonMixer.PerformClick()
+                                    DirectCast(dialog, Bel_Otomatis.Form2).ButtonTerapkan.PerformClick()
                                 End Sub)
                    Assert.Equal("Pulang", form.Label17.Text)
                    Assert.Equal("Pulang", Ui.Sql("select l17 from [Label Minggu]"))
