@@ -114,7 +114,7 @@ Partial Class Form1
         Me.LabelCR = New System.Windows.Forms.Label()
         Me.MetroButton1 = New MetroFramework.Controls.MetroButton()
         Me.MetroTabPage2 = New MetroFramework.Controls.MetroTabPage()
-        Me.canelt = New System.Windows.Forms.Label()
+        Me.LabelLaporkanBug = New System.Windows.Forms.Label()
         Me.DIY = New System.Windows.Forms.Label()
         Me.LabelCRI = New System.Windows.Forms.Label()
         Me.TentangII = New System.Windows.Forms.Label()
@@ -1353,7 +1353,7 @@ Partial Class Form1
         '
         'MetroTabPage2
         '
-        Me.MetroTabPage2.Controls.Add(Me.canelt)
+        Me.MetroTabPage2.Controls.Add(Me.LabelLaporkanBug)
         Me.MetroTabPage2.Controls.Add(Me.DIY)
         Me.MetroTabPage2.Controls.Add(Me.LabelCRI)
         Me.MetroTabPage2.Controls.Add(Me.TentangII)
@@ -1371,18 +1371,18 @@ Partial Class Form1
         Me.MetroTabPage2.VerticalScrollbarHighlightOnWheel = False
         Me.MetroTabPage2.VerticalScrollbarSize = 3
         '
-        'canelt
+        'LabelLaporkanBug
         '
-        Me.canelt.AutoSize = True
-        Me.canelt.BackColor = System.Drawing.Color.Transparent
-        Me.canelt.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.canelt.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.canelt.ForeColor = System.Drawing.Color.LimeGreen
-        Me.canelt.Location = New System.Drawing.Point(129, 155)
-        Me.canelt.Name = "canelt"
-        Me.canelt.Size = New System.Drawing.Size(97, 17)
-        Me.canelt.TabIndex = 67
-        Me.canelt.Text = "Laporkan Bug"
+        Me.LabelLaporkanBug.AutoSize = True
+        Me.LabelLaporkanBug.BackColor = System.Drawing.Color.Transparent
+        Me.LabelLaporkanBug.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.LabelLaporkanBug.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelLaporkanBug.ForeColor = System.Drawing.Color.LimeGreen
+        Me.LabelLaporkanBug.Location = New System.Drawing.Point(129, 155)
+        Me.LabelLaporkanBug.Name = "LabelLaporkanBug"
+        Me.LabelLaporkanBug.Size = New System.Drawing.Size(97, 17)
+        Me.LabelLaporkanBug.TabIndex = 67
+        Me.LabelLaporkanBug.Text = "Laporkan Bug"
         '
         'DIY
         '

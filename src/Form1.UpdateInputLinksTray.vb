@@ -184,7 +184,7 @@ Partial Public Class Form1
     Private Sub MetroTabPage2_Click(sender As Object, e As EventArgs) Handles MetroTabPage2.Click
 
     End Sub
-    Private Sub canelt_Click(sender As Object, e As EventArgs) Handles canelt.Click
+    Private Sub LabelLaporkanBug_Click(sender As Object, e As EventArgs) Handles LabelLaporkanBug.Click
         Process.Start("https://chat.whatsapp.com/INVITE_CODE")
     End Sub
 

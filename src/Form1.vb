@@ -23,7 +23,7 @@ Partial Public Class Form1
     Friend WithEvents LabelCRI As System.Windows.Forms.Label
     Friend WithEvents TentangI As System.Windows.Forms.Label
     Friend WithEvents DIY As System.Windows.Forms.Label
-    Friend WithEvents canelt As System.Windows.Forms.Label
+    Friend WithEvents LabelLaporkanBug As System.Windows.Forms.Label
 
     Sub TampilkanJadwal()
         koneksi()
@@ -230,7 +230,7 @@ Partial Public Class Form1
 
 
         ToolTip2.SetToolTip(DIY, "Klik untuk download")
-        ToolTip2.SetToolTip(canelt, "Klik untuk mengikuti")
+        ToolTip2.SetToolTip(LabelLaporkanBug, "Klik untuk mengikuti")
 
         Activate()
         MetroComboBox1.Select()
