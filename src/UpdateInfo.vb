@@ -13,14 +13,13 @@ Public Class UpdateInfo
     End Sub
 
     Private Sub UpdateInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The release notes address is read from the main window.
-        Dim read As String = Form1.aboutnew
         Dim client As New WebClient
         Dim source As String
 
         ' Downloads synchronously during Load, so the dialog appears only after the notes arrive;
         ' a failed request throws here.
-        Dim reader As StreamReader = New StreamReader(client.OpenRead(read))
+        ' The release notes address is read from the main window.
+        Dim reader As StreamReader = New StreamReader(client.OpenRead(Form1.aboutnew))
         source = reader.ReadToEnd()
         reader.Close()
         client.Dispose()
