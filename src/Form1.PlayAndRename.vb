@@ -58,7 +58,7 @@ Partial Public Class Form1
         If dr.HasRows Then
             ' The balloon is asked to stay for 3000 ms. It shows Label3's text as it is at click
             ' time, so a renamed period shows its new name.
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label3.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label3.Text, ToolTipIcon.Info)
             ' The j3 cell of that row is taken as the path of the tone file. Audio.Play starts it
             ' in the background, so this line returns while the bell is still sounding.
             My.Computer.Audio.Play(dr("j3"))
@@ -91,7 +91,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label4.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label4.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j4"))
         End If
         conn.Close()
@@ -118,7 +118,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label5.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label5.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j5"))
         End If
         conn.Close()
@@ -145,7 +145,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label6.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label6.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j6"))
         End If
         conn.Close()
@@ -172,7 +172,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label7.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label7.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j7"))
         End If
         conn.Close()
@@ -199,7 +199,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label8.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label8.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j8"))
         End If
         conn.Close()
@@ -226,7 +226,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label9.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label9.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j9"))
         End If
         conn.Close()
@@ -253,7 +253,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label10.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label10.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j10"))
         End If
         conn.Close()
@@ -280,7 +280,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label11.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label11.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j11"))
         End If
         conn.Close()
@@ -307,7 +307,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label12.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label12.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j12"))
         End If
         conn.Close()
@@ -334,7 +334,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label13.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label13.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j13"))
         End If
         conn.Close()
@@ -361,7 +361,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label14.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label14.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j14"))
         End If
         conn.Close()
@@ -389,7 +389,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label15.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label15.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j15"))
         End If
         conn.Close()
@@ -417,7 +417,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label16.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label16.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j16"))
         End If
         conn.Close()
@@ -444,7 +444,7 @@ tmpl2:
         dr.Read()
         If dr.HasRows Then
 
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label17.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label17.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr("j17"))
         End If
         conn.Close()

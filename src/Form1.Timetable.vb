@@ -196,7 +196,7 @@ Partial Public Class Form1
             conn.Close()
             ' The name is rebuilt with ".wav" appended instead of using the real extension. It
             ' shows the slot's label text, not the column name.
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label1.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label1.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -212,7 +212,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label2.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label2.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -228,7 +228,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label3.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label3.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -244,7 +244,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label4.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label4.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -264,7 +264,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label6.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label6.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -283,7 +283,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label5.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label5.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -299,7 +299,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label7.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label7.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -315,7 +315,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label8.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label8.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -335,7 +335,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label11.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label11.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -351,7 +351,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label9.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label9.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -367,7 +367,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label10.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label10.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -383,7 +383,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label12.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label12.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -399,7 +399,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label13.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label13.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -415,7 +415,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label14.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label14.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -431,7 +431,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label15.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label15.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -447,7 +447,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label16.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label16.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -463,7 +463,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@Nada", browse.FileName)
             cmd.ExecuteNonQuery()
             conn.Close()
-            MetroMessageBox.Show(Me, "" & System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label17.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MetroMessageBox.Show(Me, System.IO.Path.GetFileNameWithoutExtension(browse.FileName) & ".wav disetel sebagai nada " & Label17.Text & ".", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Question)
             browse.Reset()
         End If
     End Sub
@@ -489,7 +489,7 @@ Partial Public Class Form1
         If dr.HasRows Then
             ' The notice is shown before playback starts, so it still appears if the sound then
             ' fails. The 3000 is the timeout in milliseconds.
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label1.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label1.Text, ToolTipIcon.Info)
             ' dr.Item returns an Object that is converted to the path string. A DBNull cell fails
             ' that conversion and jumps to label a. Play runs in the background and returns at
             ' once, so the connection closes while the sound is still playing.
@@ -527,7 +527,7 @@ a:
         dr = cmd.ExecuteReader
         dr.Read()
         If dr.HasRows Then
-            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label2.Text & "", ToolTipIcon.Info)
+            NotifyIcon1.ShowBalloonTip(3000, "Bel Sekolah", "Bell : " & Label2.Text, ToolTipIcon.Info)
             My.Computer.Audio.Play(dr.Item("j2"))
             conn.Close()
         Else
