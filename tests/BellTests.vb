@@ -1,6 +1,6 @@
 Imports System.Linq
 
-''' <summary>Jobs 6 to 10: tones and bells, the tray, and the scrolling motto.</summary>
+''' <summary>Tones and bells, the tray, and the scrolling motto.</summary>
 Public Class BellTests
     ''' <summary>Writes a one-second 8 kHz mono 16-bit WAV file and returns its samples.</summary>
     Private Shared Function MakeWav(path As String) As Byte()

@@ -1,6 +1,6 @@
 Imports System.Text.RegularExpressions
 
-''' <summary>Job 1 and 3: the program starts where it was left, and the time boxes take times only.</summary>
+''' <summary>The program starts where it was left, and the time boxes take times only.</summary>
 Public Class StartTests
     <Fact>
     Public Sub StartRestoresTheSavedTimetableAndRunsTheClock()

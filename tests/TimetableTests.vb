@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 to 5: choosing, saving, renaming and the automatic day.</summary>
+''' <summary>Choosing, saving, renaming and the automatic day.</summary>
 Public Class TimetableTests
     Private Shared ReadOnly Weekday As String() = {"Minggu", "Senin", "Selasa s/d Kamis", "Selasa s/d Kamis", "Selasa s/d Kamis", "Jumat", "Sabtu"}
 

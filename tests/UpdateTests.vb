@@ -1,6 +1,6 @@
 Imports System.Linq
 
-''' <summary>Job 13: the update notice at start.</summary>
+''' <summary>The update notice at start.</summary>
 Public Class UpdateTests
     Private Shared Function Opened(name As String) As Form
         Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = name)
